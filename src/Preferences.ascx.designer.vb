@@ -553,5 +553,356 @@ Namespace ASP
             Return literal
         End Function
 
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControl__control475() As System.Web.UI.LiteralControl
+            Return New System.Web.UI.LiteralControl(vbCrLf & "                            <div style=""padding: 15px;"">" & vbCrLf & "                                <strong>Authentication option:</strong>&nbsp;")
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControlAuthenticationOptionAlert() As System.Web.UI.WebControls.Image
+            Dim image As System.Web.UI.WebControls.Image = New System.Web.UI.WebControls.Image()
+            AuthenticationOptionAlert = image
+            image.ID = "AuthenticationOptionAlert"
+            image.ImageUrl = "~/images/red-info-16.png"
+            image.ImageAlign = System.Web.UI.WebControls.ImageAlign.AbsBottom
+            image.Visible = False
+            Return image
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControl__control476() As System.Web.UI.LiteralControl
+            Return New System.Web.UI.LiteralControl("&nbsp;")
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControlAuthenticationOption() As System.Web.UI.WebControls.DropDownList
+            Dim list As System.Web.UI.WebControls.DropDownList = New System.Web.UI.WebControls.DropDownList()
+            AuthenticationOption = list
+            list.ID = "AuthenticationOption"
+            list.Items.Add(New System.Web.UI.WebControls.ListItem("Password Reset", "FormsPasswordReset"))
+            list.Items.Add(New System.Web.UI.WebControls.ListItem("ScramblePad", "ScramblePadSettings"))
+            list.Items.Add(New System.Web.UI.WebControls.ListItem("One-Time Password", "OneTimePasswordSettings"))
+            list.Items.Add(New System.Web.UI.WebControls.ListItem("YubiKey", "YubiKeySettings"))
+            list.Items.Add(New System.Web.UI.WebControls.ListItem("RADIUS", "RADIUSSettings"))
+            list.Items.Add(New System.Web.UI.WebControls.ListItem("SecurID", "SecurIDSettings"))
+            list.Items.Add(New System.Web.UI.WebControls.ListItem("AuthAnvil", "AuthAnvilSettings"))
+            list.Items.Add(New System.Web.UI.WebControls.ListItem("Duo Security", "DuoSecuritySettings"))
+            list.Items.Add(New System.Web.UI.WebControls.ListItem("SafeNet", "SafeNetSettings"))
+            list.Items.Add(New System.Web.UI.WebControls.ListItem("Email Temporary PIN Code", "EmailTempPinCodeSettings"))
+            list.Items.Add(New System.Web.UI.WebControls.ListItem("Google Authenticator", "GoogleAuthenticatorSettings"))
+            list.Items.Add(New System.Web.UI.WebControls.ListItem("Separate Password", "SeparatePasswordSettings"))
+            Return list
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControl__control504() As System.Web.UI.LiteralControl
+            Return New System.Web.UI.LiteralControl("<br /><br />" & vbCrLf & "                                ")
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControlSettingsBlock(ByVal id As String) As System.Web.UI.HtmlControls.HtmlGenericControl
+            Dim div As System.Web.UI.HtmlControls.HtmlGenericControl = New System.Web.UI.HtmlControls.HtmlGenericControl("div")
+            div.ID = id
+            Return div
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControlFormsPasswordReset() As System.Web.UI.HtmlControls.HtmlGenericControl
+            FormsPasswordReset = __BuildControlSettingsBlock("FormsPasswordReset")
+            Return FormsPasswordReset
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControl__control512() As System.Web.UI.LiteralControl
+            Return New System.Web.UI.LiteralControl(vbCrLf & "                                ")
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControlScramblePadSettings() As System.Web.UI.HtmlControls.HtmlGenericControl
+            ScramblePadSettings = __BuildControlSettingsBlock("ScramblePadSettings")
+            Return ScramblePadSettings
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControl__control517() As System.Web.UI.LiteralControl
+            Return New System.Web.UI.LiteralControl(vbCrLf & "                                ")
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControl__control518() As System.Web.UI.LiteralControl
+            Return New System.Web.UI.LiteralControl(vbCrLf & "                                    <fieldset style=""width: 900px;"">" & vbCrLf & "                                    <legend>One-Time Password</legend>" & vbCrLf & "                                        <strong>Clock drift:</strong>&nbsp;")
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControlTOTPClockDrift() As System.Web.UI.WebControls.TextBox
+            Dim textBox As System.Web.UI.WebControls.TextBox = New System.Web.UI.WebControls.TextBox()
+            TOTPClockDrift = textBox
+            textBox.ID = "TOTPClockDrift"
+            textBox.Width = New System.Web.UI.WebControls.Unit(50.0R, System.Web.UI.WebControls.UnitType.Pixel)
+            Return textBox
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControl__control519() As System.Web.UI.LiteralControl
+            Return New System.Web.UI.LiteralControl("<br /><br />" & vbCrLf & "                                        <strong>Time step (seconds):</strong>&nbsp;")
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControlTOTPTimeStep() As System.Web.UI.WebControls.TextBox
+            Dim textBox As System.Web.UI.WebControls.TextBox = New System.Web.UI.WebControls.TextBox()
+            TOTPTimeStep = textBox
+            textBox.ID = "TOTPTimeStep"
+            textBox.Width = New System.Web.UI.WebControls.Unit(50.0R, System.Web.UI.WebControls.UnitType.Pixel)
+            Return textBox
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControl__control520() As System.Web.UI.LiteralControl
+            Return New System.Web.UI.LiteralControl(vbCrLf & "                                    </fieldset>" & vbCrLf & "                                ")
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControlOneTimePasswordSettings() As System.Web.UI.HtmlControls.HtmlGenericControl
+            OneTimePasswordSettings = __BuildControlSettingsBlock("OneTimePasswordSettings")
+            Dim parser As System.Web.UI.IParserAccessor = OneTimePasswordSettings
+            parser.AddParsedSubObject(__BuildControl__control518())
+            parser.AddParsedSubObject(__BuildControlTOTPClockDrift())
+            parser.AddParsedSubObject(__BuildControl__control519())
+            parser.AddParsedSubObject(__BuildControlTOTPTimeStep())
+            parser.AddParsedSubObject(__BuildControl__control520())
+            Return OneTimePasswordSettings
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControl__control541() As System.Web.UI.LiteralControl
+            Return New System.Web.UI.LiteralControl(vbCrLf & "                                ")
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControlYubiKeySettings() As System.Web.UI.HtmlControls.HtmlGenericControl
+            YubiKeySettings = __BuildControlSettingsBlock("YubiKeySettings")
+            Return YubiKeySettings
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControl__control565() As System.Web.UI.LiteralControl
+            Return New System.Web.UI.LiteralControl(vbCrLf & "                                ")
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControlRADIUSSettings() As System.Web.UI.HtmlControls.HtmlGenericControl
+            RADIUSSettings = __BuildControlSettingsBlock("RADIUSSettings")
+            Return RADIUSSettings
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControl__control568() As System.Web.UI.LiteralControl
+            Return New System.Web.UI.LiteralControl(vbCrLf & "                                ")
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControlSecurIDSettings() As System.Web.UI.HtmlControls.HtmlGenericControl
+            SecurIDSettings = __BuildControlSettingsBlock("SecurIDSettings")
+            Return SecurIDSettings
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControl__control571() As System.Web.UI.LiteralControl
+            Return New System.Web.UI.LiteralControl(vbCrLf & "                                ")
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControlAuthAnvilSettings() As System.Web.UI.HtmlControls.HtmlGenericControl
+            AuthAnvilSettings = __BuildControlSettingsBlock("AuthAnvilSettings")
+            Return AuthAnvilSettings
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControl__control574() As System.Web.UI.LiteralControl
+            Return New System.Web.UI.LiteralControl(vbCrLf & "                                ")
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControlDuoSecuritySettings() As System.Web.UI.HtmlControls.HtmlGenericControl
+            DuoSecuritySettings = __BuildControlSettingsBlock("DuoSecuritySettings")
+            Return DuoSecuritySettings
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControl__control577() As System.Web.UI.LiteralControl
+            Return New System.Web.UI.LiteralControl(vbCrLf & "                                ")
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControlSafeNetSettings() As System.Web.UI.HtmlControls.HtmlGenericControl
+            SafeNetSettings = __BuildControlSettingsBlock("SafeNetSettings")
+            Return SafeNetSettings
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControl__control580() As System.Web.UI.LiteralControl
+            Return New System.Web.UI.LiteralControl(vbCrLf & "                                ")
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControlEmailTempPinCodeSettings() As System.Web.UI.HtmlControls.HtmlGenericControl
+            EmailTempPinCodeSettings = __BuildControlSettingsBlock("EmailTempPinCodeSettings")
+            Return EmailTempPinCodeSettings
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControl__control583() As System.Web.UI.LiteralControl
+            Return New System.Web.UI.LiteralControl(vbCrLf & "                                ")
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControl__control584() As System.Web.UI.LiteralControl
+            Return New System.Web.UI.LiteralControl(vbCrLf & "                                    <fieldset style=""width: 900px; height: 100%;"">" & vbCrLf & "                                    <legend>Google Authenticator</legend>" & vbCrLf & "                                        <div style=""padding: 10px;"">" & vbCrLf & "                                            ")
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControlGoogleOTPHidden() As System.Web.UI.HtmlControls.HtmlGenericControl
+            Dim div As System.Web.UI.HtmlControls.HtmlGenericControl = New System.Web.UI.HtmlControls.HtmlGenericControl("div")
+            GoogleOTPHidden = div
+            div.ID = "GoogleOTPHidden"
+            div.Visible = False
+            div.InnerText = "A secret key is stored. Click Show to see it and its QR code."
+            Return div
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControl__control589() As System.Web.UI.LiteralControl
+            Return New System.Web.UI.LiteralControl(vbCrLf & "                                            ")
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControl__control590() As System.Web.UI.LiteralControl
+            Return New System.Web.UI.LiteralControl(vbCrLf & "                                            <table>" & vbCrLf & "                                                <tr>" & vbCrLf & "                                                    <td>" & vbCrLf & "                                                    ")
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControlSecretKeyLabel() As System.Web.UI.WebControls.Label
+            Dim label As System.Web.UI.WebControls.Label = New System.Web.UI.WebControls.Label()
+            SecretKeyLabel = label
+            label.ID = "SecretKeyLabel"
+            label.Text = "<strong>Secret Key:</strong>&nbsp;"
+            label.Visible = False
+            Return label
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControlSecretKey() As System.Web.UI.WebControls.Label
+            Dim label As System.Web.UI.WebControls.Label = New System.Web.UI.WebControls.Label()
+            SecretKey = label
+            label.ID = "SecretKey"
+            label.Visible = False
+            Return label
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControl__control591() As System.Web.UI.LiteralControl
+            Return New System.Web.UI.LiteralControl("<br /><br />" & vbCrLf & "                                                    ")
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControlAuthenticatorButton(ByVal id As String, ByVal text As String) As System.Web.UI.WebControls.LinkButton
+            Dim button As System.Web.UI.WebControls.LinkButton = New System.Web.UI.WebControls.LinkButton()
+            button.ID = id
+            button.Text = text
+            button.CssClass = "stLink2"
+            button.CausesValidation = False
+            Return button
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControlShowButton() As System.Web.UI.WebControls.LinkButton
+            ShowButton = __BuildControlAuthenticatorButton("ShowButton", "Show")
+            Return ShowButton
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControl__control592() As System.Web.UI.LiteralControl
+            Return New System.Web.UI.LiteralControl(vbCrLf & "                                                    ")
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControlGenerateButton() As System.Web.UI.WebControls.LinkButton
+            GenerateButton = __BuildControlAuthenticatorButton("GenerateButton", "Generate")
+            Return GenerateButton
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControl__control593() As System.Web.UI.LiteralControl
+            Return New System.Web.UI.LiteralControl(vbCrLf & "                                                    ")
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControlClearButton() As System.Web.UI.WebControls.LinkButton
+            ClearButton = __BuildControlAuthenticatorButton("ClearButton", "Clear")
+            Return ClearButton
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControl__control594() As System.Web.UI.LiteralControl
+            Return New System.Web.UI.LiteralControl(vbCrLf & "                                                    </td>" & vbCrLf & "                                                    <td>" & vbCrLf & "                                                    ")
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Sub __BuildControl__control595(ByVal settings As Telerik.Web.UI.QRCodeSettings)
+            settings.ErrorCorrectionLevel = Telerik.Web.UI.ErrorCorrectionLevel.M
+        End Sub
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControlMobileAccessPage() As Telerik.Web.UI.RadPageView
+            Dim pageView As Telerik.Web.UI.RadPageView = New Telerik.Web.UI.RadPageView()
+            MobileAccessPage = pageView
+            pageView.ID = "MobileAccessPage"
+            Dim parser As System.Web.UI.IParserAccessor = pageView
+            parser.AddParsedSubObject(__BuildControl__control605())
+            parser.AddParsedSubObject(__BuildControlMobileAccessEnabledDIV())
+            parser.AddParsedSubObject(__BuildControl__control607())
+            parser.AddParsedSubObject(__BuildControlMobileAccessDisabledDIV())
+            parser.AddParsedSubObject(__BuildControl__control610())
+            parser.AddParsedSubObject(__BuildControlMobileHomePageAlert())
+            parser.AddParsedSubObject(__BuildControl__control611())
+            parser.AddParsedSubObject(__BuildControlMobileHomePage())
+            parser.AddParsedSubObject(__BuildControl__control615())
+            parser.AddParsedSubObject(__BuildControlMobileMaxRecordsAlert())
+            parser.AddParsedSubObject(__BuildControlMobileMaxRecords())
+            parser.AddParsedSubObject(__BuildControl__control616())
+            parser.AddParsedSubObject(__BuildControl__control617())
+            parser.AddParsedSubObject(__BuildControlMobileAccessPin())
+            parser.AddParsedSubObject(__BuildControl__control618())
+            Return pageView
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControlMobileMaxRecords() As System.Web.UI.WebControls.TextBox
+            Dim textBox As System.Web.UI.WebControls.TextBox = New System.Web.UI.WebControls.TextBox()
+            MobileMaxRecords = textBox
+            textBox.ID = "MobileMaxRecords"
+            textBox.Width = New System.Web.UI.WebControls.Unit(50.0R, System.Web.UI.WebControls.UnitType.Pixel)
+            Return textBox
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControl__control617() As System.Web.UI.LiteralControl
+            Return New System.Web.UI.LiteralControl("<br /><br />" & vbCrLf & "                                <strong>Mobile access PIN:</strong>&nbsp;")
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControlMobileAccessPin() As System.Web.UI.WebControls.TextBox
+            Dim textBox As System.Web.UI.WebControls.TextBox = New System.Web.UI.WebControls.TextBox()
+            MobileAccessPin = textBox
+            textBox.ID = "MobileAccessPin"
+            textBox.Width = New System.Web.UI.WebControls.Unit(100.0R, System.Web.UI.WebControls.UnitType.Pixel)
+            Return textBox
+        End Function
+
+        <System.Diagnostics.DebuggerNonUserCode>
+        Private Function __BuildControl__control618() As System.Web.UI.LiteralControl
+            Return New System.Web.UI.LiteralControl(vbCrLf & "                            </div>" & vbCrLf & "                        ")
+        End Function
+
     End Class
 End Namespace

@@ -666,5 +666,183 @@ Partial Public Class preferences_default_aspx
         result = literal
         Return result
     End Function
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control103() As System.Web.UI.LiteralControl
+        Return New System.Web.UI.LiteralControl(vbCrLf & "                        ")
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlEmptyPageView(ByVal id As String) As Telerik.Web.UI.RadPageView
+        Dim pageView As Telerik.Web.UI.RadPageView = New Telerik.Web.UI.RadPageView()
+        pageView.ID = id
+        Return pageView
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlHomePage() As Telerik.Web.UI.RadPageView
+        HomePage = __BuildControlEmptyPageView("HomePage")
+        Return HomePage
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control128() As System.Web.UI.LiteralControl
+        Return New System.Web.UI.LiteralControl(vbCrLf & "                        ")
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlRemoteSessionLauncherPage() As Telerik.Web.UI.RadPageView
+        RemoteSessionLauncherPage = __BuildControlEmptyPageView("RemoteSessionLauncherPage")
+        Return RemoteSessionLauncherPage
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control141() As System.Web.UI.LiteralControl
+        Return New System.Web.UI.LiteralControl(vbCrLf & "                        ")
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlMiscellaneousPage() As Telerik.Web.UI.RadPageView
+        MiscellaneousPage = __BuildControlEmptyPageView("MiscellaneousPage")
+        Return MiscellaneousPage
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control416() As System.Web.UI.LiteralControl
+        Return New System.Web.UI.LiteralControl(vbCrLf & "                        ")
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlColorThemePage() As Telerik.Web.UI.RadPageView
+        ColorThemePage = __BuildControlEmptyPageView("ColorThemePage")
+        Return ColorThemePage
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control474() As System.Web.UI.LiteralControl
+        Return New System.Web.UI.LiteralControl(vbCrLf & "                        ")
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control621() As System.Web.UI.LiteralControl
+        Return New System.Web.UI.LiteralControl(vbCrLf & "                        ")
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control622() As System.Web.UI.LiteralControl
+        Return New System.Web.UI.LiteralControl(vbCrLf & "                            <div style=""padding: 15px;"">" & vbCrLf & "                                ")
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlDiv1() As System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim div As System.Web.UI.HtmlControls.HtmlGenericControl = New System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        Div1 = div
+        div.ID = "Div1"
+        div.InnerText = "Please select the options below for the browser extension."
+        Return div
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control624() As System.Web.UI.LiteralControl
+        Return New System.Web.UI.LiteralControl(vbCrLf & "                                <br />" & vbCrLf & "                                <fieldset style=""width: 900px;"">" & vbCrLf & "                                <legend>Auto Logout</legend>" & vbCrLf & "                                    <strong>Log out of the browser extension when the browser closes:</strong>")
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlBEAutoLogoutAfterClose() As System.Web.UI.WebControls.RadioButtonList
+        Dim radioList As System.Web.UI.WebControls.RadioButtonList = New System.Web.UI.WebControls.RadioButtonList()
+        BEAutoLogoutAfterClose = radioList
+        radioList.ID = "BEAutoLogoutAfterClose"
+        radioList.RepeatDirection = System.Web.UI.WebControls.RepeatDirection.Horizontal
+        radioList.Items.Add(New System.Web.UI.WebControls.ListItem("Yes", "True"))
+        radioList.Items.Add(New System.Web.UI.WebControls.ListItem("No", "False"))
+        radioList.SelectedIndex = 1
+        Return radioList
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control628() As System.Web.UI.LiteralControl
+        Return New System.Web.UI.LiteralControl(vbCrLf & "                                    <strong>Log out of the browser extension after being idle for (minutes):</strong>&nbsp;")
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlBEAutoLogoutIdle() As System.Web.UI.WebControls.TextBox
+        Dim textBox As System.Web.UI.WebControls.TextBox = New System.Web.UI.WebControls.TextBox()
+        BEAutoLogoutIdle = textBox
+        textBox.ID = "BEAutoLogoutIdle"
+        textBox.Width = New System.Web.UI.WebControls.Unit(50.0R, System.Web.UI.WebControls.UnitType.Pixel)
+        Return textBox
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control629() As System.Web.UI.LiteralControl
+        Return New System.Web.UI.LiteralControl(vbCrLf & "                                    ")
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlBrowserSystemSettingsApplied() As System.Web.UI.HtmlControls.HtmlGenericControl
+        Dim div As System.Web.UI.HtmlControls.HtmlGenericControl = New System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        BrowserSystemSettingsApplied = div
+        div.ID = "BrowserSystemSettingsApplied"
+        div.Visible = False
+        Return div
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control632() As System.Web.UI.LiteralControl
+        Return New System.Web.UI.LiteralControl(vbCrLf & "                                </fieldset>" & vbCrLf & "                                <br />" & vbCrLf & "                                <fieldset style=""width: 900px;"">" & vbCrLf & "                                <legend>URLs</legend>" & vbCrLf & "                                    <strong>URL:</strong>&nbsp;")
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlURL() As System.Web.UI.WebControls.TextBox
+        Dim textBox As System.Web.UI.WebControls.TextBox = New System.Web.UI.WebControls.TextBox()
+        URL = textBox
+        textBox.ID = "URL"
+        textBox.Width = New System.Web.UI.WebControls.Unit(565.0R, System.Web.UI.WebControls.UnitType.Pixel)
+        Return textBox
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control633() As System.Web.UI.LiteralControl
+        Return New System.Web.UI.LiteralControl("&nbsp;")
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlAddButton() As System.Web.UI.WebControls.LinkButton
+        Dim button As System.Web.UI.WebControls.LinkButton = New System.Web.UI.WebControls.LinkButton()
+        AddButton = button
+        button.ID = "AddButton"
+        button.CssClass = "stLink2"
+        button.Text = "Add"
+        button.ValidationGroup = "URL"
+        Return button
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control635() As System.Web.UI.LiteralControl
+        Return New System.Web.UI.LiteralControl("<br /><br />" & vbCrLf & "                                    ")
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control638() As Telerik.Web.UI.GridTemplateColumn
+        Dim column As Telerik.Web.UI.GridTemplateColumn = New Telerik.Web.UI.GridTemplateColumn()
+        column.UniqueName = "SettingID"
+        column.DataField = "SettingID"
+        column.HeaderText = "SettingID"
+        column.Visible = False
+        Return column
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control644() As System.Web.UI.LiteralControl
+        Return New System.Web.UI.LiteralControl(vbCrLf & "                                                            ")
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Sub __BuildControl__control646(ByVal items As Telerik.Web.UI.RadMenuItemCollection)
+        Dim deleteItem As Telerik.Web.UI.RadMenuItem = New Telerik.Web.UI.RadMenuItem()
+        deleteItem.Text = "Delete"
+        deleteItem.Value = "Delete"
+        items.Add(deleteItem)
+    End Sub
+
 End Class
 End Namespace

@@ -267,5 +267,275 @@ Partial Public Class preferences_default_aspx
         MyBase.ProcessRequest(context)
     End Sub
 
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control88() As LiteralControl
+        Return New LiteralControl(vbCrLf & "    <div class=""page"">" & vbCrLf & "        ")
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control89() As LiteralControl
+        Return New LiteralControl(vbCrLf & "            <div class=""pageContent"">" & vbCrLf & "                <h1 class=""pageTitle"">")
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlImage1() As Image
+        Dim image As New Image()
+        Image1 = image
+        image.ID = "Image1"
+        image.ImageUrl = "~/images/preferences-32.png"
+        image.ImageAlign = ImageAlign.AbsMiddle
+        Return image
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control90() As LiteralControl
+        Return New LiteralControl("&nbsp;Preferences</h1>" & vbCrLf & "                ")
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlUserAccountPolicyLabel() As HtmlGenericControl
+        Dim span As New HtmlGenericControl("span")
+        UserAccountPolicyLabel = span
+        span.ID = "UserAccountPolicyLabel"
+        span.Visible = False
+        Return span
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control93() As LiteralControl
+        Return New LiteralControl(vbCrLf & "                ")
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlRadTabStrip1() As Global.Telerik.Web.UI.RadTabStrip
+        Dim tabStrip As New Global.Telerik.Web.UI.RadTabStrip()
+        RadTabStrip1 = tabStrip
+        tabStrip.ID = "RadTabStrip1"
+        tabStrip.Skin = "Metro"
+        tabStrip.MultiPageID = "RadMultiPage1"
+        tabStrip.SelectedIndex = 0
+        For Each text As String In New String() {"Home", "Remote Session Launcher", "Miscellaneous", "Color Theme", "Authentication Options", "Mobile Access", "Browser Extension"}
+            tabStrip.Tabs.Add(New Global.Telerik.Web.UI.RadTab() With {.Text = text})
+        Next
+        Return tabStrip
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control102() As LiteralControl
+        Return New LiteralControl(vbCrLf & "                ")
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlRegularExpressionValidator5() As RegularExpressionValidator
+        Dim validator As New RegularExpressionValidator()
+        RegularExpressionValidator5 = validator
+        validator.ID = "RegularExpressionValidator5"
+        validator.ControlToValidate = "BEAutoLogoutIdle"
+        validator.Display = ValidatorDisplay.None
+        validator.ValidationExpression = "^\d+$"
+        validator.ErrorMessage = "Please enter a whole number of minutes for the browser extension's idle logout"
+        Return validator
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlDisabledRegularExpressionValidator(id As String) As RegularExpressionValidator
+        Return New RegularExpressionValidator() With {.ID = id, .Enabled = False, .Visible = False}
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlRegularExpressionValidator6() As RegularExpressionValidator
+        RegularExpressionValidator6 = __BuildControlDisabledRegularExpressionValidator("RegularExpressionValidator6")
+        Return RegularExpressionValidator6
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlRegularExpressionValidator7() As RegularExpressionValidator
+        RegularExpressionValidator7 = __BuildControlDisabledRegularExpressionValidator("RegularExpressionValidator7")
+        Return RegularExpressionValidator7
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlRegularExpressionValidator8() As RegularExpressionValidator
+        RegularExpressionValidator8 = __BuildControlDisabledRegularExpressionValidator("RegularExpressionValidator8")
+        Return RegularExpressionValidator8
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlRegularExpressionValidator9() As RegularExpressionValidator
+        RegularExpressionValidator9 = __BuildControlDisabledRegularExpressionValidator("RegularExpressionValidator9")
+        Return RegularExpressionValidator9
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlRegularExpressionValidator10() As RegularExpressionValidator
+        RegularExpressionValidator10 = __BuildControlDisabledRegularExpressionValidator("RegularExpressionValidator10")
+        Return RegularExpressionValidator10
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlRegularExpressionValidator11() As RegularExpressionValidator
+        RegularExpressionValidator11 = __BuildControlDisabledRegularExpressionValidator("RegularExpressionValidator11")
+        Return RegularExpressionValidator11
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlRegularExpressionValidator12() As RegularExpressionValidator
+        RegularExpressionValidator12 = __BuildControlDisabledRegularExpressionValidator("RegularExpressionValidator12")
+        Return RegularExpressionValidator12
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlRequiredFieldValidator1() As RequiredFieldValidator
+        Dim validator As New RequiredFieldValidator()
+        RequiredFieldValidator1 = validator
+        validator.ID = "RequiredFieldValidator1"
+        validator.ControlToValidate = "URL"
+        validator.ValidationGroup = "URL"
+        validator.Display = ValidatorDisplay.Dynamic
+        validator.ErrorMessage = "Please enter a URL to add"
+        Return validator
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlDisabledRequiredFieldValidator(id As String) As RequiredFieldValidator
+        Return New RequiredFieldValidator() With {.ID = id, .Enabled = False, .Visible = False}
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlRequiredFieldValidator2() As RequiredFieldValidator
+        RequiredFieldValidator2 = __BuildControlDisabledRequiredFieldValidator("RequiredFieldValidator2")
+        Return RequiredFieldValidator2
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlRequiredFieldValidator3() As RequiredFieldValidator
+        RequiredFieldValidator3 = __BuildControlDisabledRequiredFieldValidator("RequiredFieldValidator3")
+        Return RequiredFieldValidator3
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlRequiredFieldValidator4() As RequiredFieldValidator
+        RequiredFieldValidator4 = __BuildControlDisabledRequiredFieldValidator("RequiredFieldValidator4")
+        Return RequiredFieldValidator4
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlRequiredFieldValidator5() As RequiredFieldValidator
+        RequiredFieldValidator5 = __BuildControlDisabledRequiredFieldValidator("RequiredFieldValidator5")
+        Return RequiredFieldValidator5
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlRequiredFieldValidator6() As RequiredFieldValidator
+        RequiredFieldValidator6 = __BuildControlDisabledRequiredFieldValidator("RequiredFieldValidator6")
+        Return RequiredFieldValidator6
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlRequiredFieldValidator7() As RequiredFieldValidator
+        RequiredFieldValidator7 = __BuildControlDisabledRequiredFieldValidator("RequiredFieldValidator7")
+        Return RequiredFieldValidator7
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlRequiredFieldValidator8() As RequiredFieldValidator
+        RequiredFieldValidator8 = __BuildControlDisabledRequiredFieldValidator("RequiredFieldValidator8")
+        Return RequiredFieldValidator8
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlValidationSummary1() As ValidationSummary
+        Dim summary As New ValidationSummary()
+        ValidationSummary1 = summary
+        summary.ID = "ValidationSummary1"
+        summary.HeaderText = "Please correct the following:"
+        Return summary
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control671() As LiteralControl
+        Return New LiteralControl(vbCrLf & "        ")
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control672() As LiteralControl
+        Return New LiteralControl(vbCrLf & "        ")
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control673() As LiteralControl
+        Return New LiteralControl(vbCrLf & "        ")
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control674() As LiteralControl
+        Return New LiteralControl(vbCrLf & "        ")
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control675() As LiteralControl
+        Return New LiteralControl(vbCrLf & "        ")
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control676() As LiteralControl
+        Return New LiteralControl(vbCrLf & "        ")
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control677() As LiteralControl
+        Return New LiteralControl(vbCrLf & "        ")
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control678() As LiteralControl
+        Return New LiteralControl(vbCrLf & "        ")
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control679() As LiteralControl
+        Return New LiteralControl(vbCrLf & "        ")
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control680() As LiteralControl
+        Return New LiteralControl(vbCrLf & "        ")
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control681() As LiteralControl
+        Return New LiteralControl(vbCrLf & "        ")
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control682() As LiteralControl
+        Return New LiteralControl(vbCrLf & "        ")
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control683() As LiteralControl
+        Return New LiteralControl(vbCrLf & "        ")
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control684() As LiteralControl
+        Return New LiteralControl(vbCrLf & "        ")
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control685() As LiteralControl
+        Return New LiteralControl(vbCrLf & "        ")
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control686() As LiteralControl
+        Return New LiteralControl(vbCrLf & "        ")
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControl__control687() As LiteralControl
+        Return New LiteralControl(vbCrLf & "        ")
+    End Function
+
 End Class
 End Namespace

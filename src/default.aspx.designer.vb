@@ -498,5 +498,20 @@ Partial Public Class preferences_default_aspx
         Me.__BuildControl__control40(__ctrl.UpdatedControls)
         Return __ctrl
     End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlRadAjaxManager1() As RadAjaxManager
+        Dim __ctrl As RadAjaxManager = New RadAjaxManager()
+        Me.RadAjaxManager1 = __ctrl
+        __ctrl.ID = "RadAjaxManager1"
+        __ctrl.AjaxSettings.Add(Me.__BuildControl__control11())
+        __ctrl.AjaxSettings.Add(Me.__BuildControl__control14())
+        __ctrl.AjaxSettings.Add(Me.__BuildControl__control17())
+        __ctrl.AjaxSettings.Add(Me.__BuildControl__control20())
+        __ctrl.AjaxSettings.Add(Me.__BuildControl__control24())
+        __ctrl.AjaxSettings.Add(Me.__BuildControl__control31())
+        __ctrl.AjaxSettings.Add(Me.__BuildControl__control39())
+        Return __ctrl
+    End Function
 End Class
 End Namespace

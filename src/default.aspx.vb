@@ -1,0 +1,99 @@
+Imports Telerik.Web.UI
+
+' Code-behind of the user Preferences page (~/preferences/Default.aspx).
+Partial Public Class preferences_default
+    Inherits System.Web.UI.Page
+    Implements System.Web.SessionState.IRequiresSessionState
+
+    Protected WithEvents Head1 As HtmlHead
+    Protected WithEvents litHead As Literal
+    Protected WithEvents RadCodeBlock1 As RadCodeBlock
+    Protected WithEvents form1 As HtmlForm
+    Protected WithEvents RadScriptManager1 As RadScriptManager
+    Protected WithEvents RadAjaxManager1 As RadAjaxManager
+    Protected WithEvents MainPanel As RadAjaxPanel
+    Protected WithEvents Image1 As Image
+    Protected WithEvents UserAccountPolicyLabel As HtmlGenericControl
+    Protected WithEvents RadTabStrip1 As RadTabStrip
+    Protected WithEvents RadMultiPage1 As RadMultiPage
+    Protected WithEvents HomePage As RadPageView
+    Protected WithEvents RemoteSessionLauncherPage As RadPageView
+    Protected WithEvents MiscellaneousPage As RadPageView
+    Protected WithEvents ColorThemePage As RadPageView
+    Protected WithEvents AuthenticationOptionsPage As RadPageView
+    Protected WithEvents AuthenticationOptionAlert As Image
+    Protected WithEvents AuthenticationOption As DropDownList
+    Protected WithEvents FormsPasswordReset As HtmlGenericControl
+    Protected WithEvents ScramblePadSettings As HtmlGenericControl
+    Protected WithEvents OneTimePasswordSettings As HtmlGenericControl
+    Protected WithEvents TOTPClockDrift As TextBox
+    Protected WithEvents TOTPTimeStep As TextBox
+    Protected WithEvents YubiKeySettings As HtmlGenericControl
+    Protected WithEvents RADIUSSettings As HtmlGenericControl
+    Protected WithEvents SecurIDSettings As HtmlGenericControl
+    Protected WithEvents AuthAnvilSettings As HtmlGenericControl
+    Protected WithEvents DuoSecuritySettings As HtmlGenericControl
+    Protected WithEvents SafeNetSettings As HtmlGenericControl
+    Protected WithEvents EmailTempPinCodeSettings As HtmlGenericControl
+    Protected WithEvents GoogleAuthenticatorSettings As HtmlGenericControl
+    Protected WithEvents GoogleOTPHidden As HtmlGenericControl
+    Protected WithEvents GoogleOTPVisible As HtmlGenericControl
+    Protected WithEvents SecretKeyLabel As Label
+    Protected WithEvents SecretKey As Label
+    Protected WithEvents ShowButton As LinkButton
+    Protected WithEvents GenerateButton As LinkButton
+    Protected WithEvents ClearButton As LinkButton
+    Protected WithEvents RadBarcode1 As RadBarcode
+    Protected WithEvents SeparatePasswordSettings As HtmlGenericControl
+    Protected WithEvents AuthPassword2 As HtmlGenericControl
+    Protected WithEvents SeparatePassword As TextBox
+    Protected WithEvents MobileAccessPage As RadPageView
+    Protected WithEvents MobileAccessEnabledDIV As HtmlGenericControl
+    Protected WithEvents MobileAccessDisabledDIV As HtmlGenericControl
+    Protected WithEvents Image3 As Image
+    Protected WithEvents MobileHomePageAlert As Image
+    Protected WithEvents MobileHomePage As RadioButtonList
+    Protected WithEvents MobileMaxRecordsAlert As Image
+    Protected WithEvents MobileMaxRecords As TextBox
+    Protected WithEvents MobileAccessPin As TextBox
+    Protected WithEvents BrowserExtensionPage As RadPageView
+    Protected WithEvents Div1 As HtmlGenericControl
+    Protected WithEvents BEAutoLogoutAfterClose As RadioButtonList
+    Protected WithEvents BEAutoLogoutIdle As TextBox
+    Protected WithEvents BrowserSystemSettingsApplied As HtmlGenericControl
+    Protected WithEvents URL As TextBox
+    Protected WithEvents AddButton As LinkButton
+    Protected WithEvents RadGrid1 As RadGrid
+    Protected WithEvents SaveButton As LinkButton
+    Protected WithEvents SaveCloseButton As LinkButton
+    Protected WithEvents RegularExpressionValidator1 As RegularExpressionValidator
+    Protected WithEvents RegularExpressionValidator2 As RegularExpressionValidator
+    Protected WithEvents RegularExpressionValidator3 As RegularExpressionValidator
+    Protected WithEvents RegularExpressionValidator4 As RegularExpressionValidator
+    Protected WithEvents RegularExpressionValidator5 As RegularExpressionValidator
+    Protected WithEvents RegularExpressionValidator6 As RegularExpressionValidator
+    Protected WithEvents RegularExpressionValidator7 As RegularExpressionValidator
+    Protected WithEvents RegularExpressionValidator8 As RegularExpressionValidator
+    Protected WithEvents RegularExpressionValidator9 As RegularExpressionValidator
+    Protected WithEvents RegularExpressionValidator10 As RegularExpressionValidator
+    Protected WithEvents RegularExpressionValidator11 As RegularExpressionValidator
+    Protected WithEvents RegularExpressionValidator12 As RegularExpressionValidator
+    Protected WithEvents RequiredFieldValidator1 As RequiredFieldValidator
+    Protected WithEvents RequiredFieldValidator2 As RequiredFieldValidator
+    Protected WithEvents RequiredFieldValidator3 As RequiredFieldValidator
+    Protected WithEvents RequiredFieldValidator4 As RequiredFieldValidator
+    Protected WithEvents RequiredFieldValidator5 As RequiredFieldValidator
+    Protected WithEvents RequiredFieldValidator6 As RequiredFieldValidator
+    Protected WithEvents RequiredFieldValidator7 As RequiredFieldValidator
+    Protected WithEvents RequiredFieldValidator8 As RequiredFieldValidator
+    Protected WithEvents ValidationSummary1 As ValidationSummary
+    Protected WithEvents HiddenGoogleSecretKey As TextBox
+
+    ' Mono's System.Web has no Control.ValidateRequestMode, which the page class sets to Disabled in
+    ' FrameworkInitialize; web.config's <pages validateRequest="false"> gives that under Mono.
+    Public Shadows Property ValidateRequestMode As ValidateRequestMode
+
+    Protected Sub RadMenu1_ItemClick(sender As Object, e As RadMenuEventArgs)
+    End Sub
+
+End Class
