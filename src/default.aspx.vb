@@ -1,3 +1,4 @@
+Imports System.Data
 Imports Telerik.Web.UI
 
 ' Code-behind of the user Preferences page (~/preferences/Default.aspx).
@@ -95,5 +96,69 @@ Partial Public Class preferences_default
 
     Protected Sub RadMenu1_ItemClick(sender As Object, e As RadMenuEventArgs)
     End Sub
+
+    ' The user's stored preferences fill the page's fields on the first GET.
+    Private Sub Page_Load(sender As Object, e As EventArgs) Handles Me.Load
+        If IsPostBack Then Return
+        Dim row As DataRow = UserPreferences(ReadStore())
+        If row Is Nothing Then Return
+        AuthenticationOption.SelectedValue = row("AuthenticationOption").ToString()
+        MobileHomePage.SelectedValue = row("MobileHomePage").ToString()
+        MobileMaxRecords.Text = row("MobileMaxRecords").ToString()
+        MobileAccessPin.Text = row("MobileAccessPin").ToString()
+        TOTPClockDrift.Text = row("TOTPClockDrift").ToString()
+        TOTPTimeStep.Text = row("TOTPTimeStep").ToString()
+        BEAutoLogoutAfterClose.SelectedValue = row("BEAutoLogoutAfterClose").ToString()
+        BEAutoLogoutIdle.Text = row("BEAutoLogoutIdle").ToString()
+    End Sub
+
+    Private Sub SaveButton_Click(sender As Object, e As EventArgs) Handles SaveButton.Click
+        SavePreferences()
+    End Sub
+
+    Private Sub SaveCloseButton_Click(sender As Object, e As EventArgs) Handles SaveCloseButton.Click
+        If SavePreferences() Then Response.Redirect("~/")
+    End Sub
+
+    ' Stores every preference field of the page when the validators pass; the ValidationSummary shows why not.
+    Private Function SavePreferences() As Boolean
+        If Not Page.IsValid Then Return False
+        SyncLock StoreLock
+            Dim store As DataSet = ReadStore()
+            Dim row As DataRow = UserPreferences(store)
+            If row Is Nothing Then
+                row = store.Tables("UserPreferences").NewRow()
+                row("UserName") = User.Identity.Name
+                store.Tables("UserPreferences").Rows.Add(row)
+            End If
+            row("AuthenticationOption") = AuthenticationOption.SelectedValue
+            row("MobileHomePage") = MobileHomePage.SelectedValue
+            row("MobileMaxRecords") = MobileMaxRecords.Text
+            row("MobileAccessPin") = MobileAccessPin.Text
+            row("TOTPClockDrift") = TOTPClockDrift.Text
+            row("TOTPTimeStep") = TOTPTimeStep.Text
+            row("BEAutoLogoutAfterClose") = BEAutoLogoutAfterClose.SelectedValue
+            row("BEAutoLogoutIdle") = BEAutoLogoutIdle.Text
+            store.WriteXml(Server.MapPath("~/App_Data/Preferences.xml"))
+        End SyncLock
+        Return True
+    End Function
+
+    ' The store: App_Data/Preferences.xml read as a DataSet of the schema App_Data/Preferences.xsd.
+    Private Shared ReadOnly StoreLock As New Object()
+
+    Private Function ReadStore() As DataSet
+        Dim store As New DataSet()
+        SyncLock StoreLock
+            store.ReadXmlSchema(Server.MapPath("~/App_Data/Preferences.xsd"))
+            Dim path As String = Server.MapPath("~/App_Data/Preferences.xml")
+            If System.IO.File.Exists(path) Then store.ReadXml(path)
+        End SyncLock
+        Return store
+    End Function
+
+    Private Function UserPreferences(store As DataSet) As DataRow
+        Return store.Tables("UserPreferences").Rows.Find(User.Identity.Name)
+    End Function
 
 End Class

@@ -1,0 +1,2 @@
+' The tests share the host's one store: run them one after another.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
