@@ -110,6 +110,43 @@ Partial Public Class preferences_default
         TOTPTimeStep.Text = row("TOTPTimeStep").ToString()
         BEAutoLogoutAfterClose.SelectedValue = row("BEAutoLogoutAfterClose").ToString()
         BEAutoLogoutIdle.Text = row("BEAutoLogoutIdle").ToString()
+        HiddenGoogleSecretKey.Text = row("GoogleSecretKey").ToString()
+        GoogleOTPHidden.Visible = HiddenGoogleSecretKey.Text <> ""
+    End Sub
+
+    ' The chosen authentication option's settings block shows and the others are hidden; the head script
+    ' does the same in the browser when the choice changes.
+    Private Sub Page_PreRender(sender As Object, e As EventArgs) Handles Me.PreRender
+        For Each item As ListItem In AuthenticationOption.Items
+            CType(AuthenticationOptionsPage.FindControl(item.Value), HtmlGenericControl).Attributes("style") = If(item.Value = AuthenticationOption.SelectedValue, "display: block;", "display: none;")
+        Next
+    End Sub
+
+    ' Generate makes a new random secret key for an authenticator app; Save stores it.
+    Private Sub GenerateButton_Click(sender As Object, e As EventArgs) Handles GenerateButton.Click
+        ShowSecretKey(OtpNet.Base32Encoding.ToString(OtpNet.KeyGeneration.GenerateRandomKey(20)))
+    End Sub
+
+    Private Sub ShowButton_Click(sender As Object, e As EventArgs) Handles ShowButton.Click
+        Dim row As DataRow = UserPreferences(ReadStore())
+        ShowSecretKey(If(row Is Nothing, "", row("GoogleSecretKey").ToString()))
+    End Sub
+
+    ' Clear hides the key and its code; Save removes the stored one.
+    Private Sub ClearButton_Click(sender As Object, e As EventArgs) Handles ClearButton.Click
+        ShowSecretKey("")
+    End Sub
+
+    ' Shows the key and its QR code, an otpauth URI that authenticator apps read, and keeps the key in
+    ' HiddenGoogleSecretKey for Save; an empty key hides both.
+    Private Sub ShowSecretKey(key As String)
+        HiddenGoogleSecretKey.Text = key
+        SecretKey.Text = key
+        SecretKeyLabel.Visible = key <> ""
+        SecretKey.Visible = key <> ""
+        GoogleOTPHidden.Visible = False
+        Dim issuer As String = Uri.EscapeDataString(Request.Url.Host)
+        RadBarcode1.Text = If(key = "", "", String.Format("otpauth://totp/{0}:{1}?secret={2}&issuer={0}", issuer, Uri.EscapeDataString(User.Identity.Name), key))
     End Sub
 
     Private Sub SaveButton_Click(sender As Object, e As EventArgs) Handles SaveButton.Click
@@ -139,9 +176,18 @@ Partial Public Class preferences_default
             row("TOTPTimeStep") = TOTPTimeStep.Text
             row("BEAutoLogoutAfterClose") = BEAutoLogoutAfterClose.SelectedValue
             row("BEAutoLogoutIdle") = BEAutoLogoutIdle.Text
+            row("GoogleSecretKey") = HiddenGoogleSecretKey.Text
+            If SeparatePassword.Text <> "" Then row("SeparatePassword") = HashPassword(SeparatePassword.Text)
             store.WriteXml(Server.MapPath("~/App_Data/Preferences.xml"))
         End SyncLock
         Return True
+    End Function
+
+    ' A salted PBKDF2 hash of the password, stored as "salt:hash" in Base64; the password itself is never stored.
+    Private Shared Function HashPassword(password As String) As String
+        Using derive As New System.Security.Cryptography.Rfc2898DeriveBytes(password, 16, 10000)
+            Return Convert.ToBase64String(derive.Salt) & ":" & Convert.ToBase64String(derive.GetBytes(32))
+        End Using
     End Function
 
     ' The store: App_Data/Preferences.xml read as a DataSet of the schema App_Data/Preferences.xsd.

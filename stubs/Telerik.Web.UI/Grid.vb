@@ -256,12 +256,24 @@ Namespace Telerik.Web.UI
         Public Property ErrorCorrectionLevel As ErrorCorrectionLevel = ErrorCorrectionLevel.M
     End Class
 
-    ' Renders its Text as a QR code image (QRCoder) when Type is QRCode.
+    ' Renders its Text, kept across postbacks, as a QR code image (QRCoder) when Type is QRCode; nothing without Text.
     Public Class RadBarcode
         Inherits WebControl
         Public Property Type As BarcodeType
-        Public Property Text As String
         Public ReadOnly Property QRCodeSettings As New QRCodeSettings
+
+        Public Property Text As String
+            Get
+                Return CStr(ViewState("Text"))
+            End Get
+            Set(value As String)
+                ViewState("Text") = value
+            End Set
+        End Property
+
+        Protected Overrides Sub Render(writer As HtmlTextWriter)
+            If Not String.IsNullOrEmpty(Text) Then MyBase.Render(writer)
+        End Sub
 
         Protected Overrides ReadOnly Property TagKey As HtmlTextWriterTag
             Get
