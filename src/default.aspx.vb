@@ -94,11 +94,41 @@ Partial Public Class preferences_default
     ' FrameworkInitialize; web.config's <pages validateRequest="false"> gives that under Mono.
     Public Shadows Property ValidateRequestMode As ValidateRequestMode
 
+    ' The menu of a grid row deletes that row's URL (the head script's onGridMenuClicked1 asks first).
     Protected Sub RadMenu1_ItemClick(sender As Object, e As RadMenuEventArgs)
+        Dim item As GridDataItem = CType(CType(sender, RadMenu).NamingContainer, GridDataItem)
+        SyncLock StoreLock
+            Dim store As DataSet = ReadStore()
+            store.Tables("URLs").Rows.Find(item.GetDataKeyValue("SettingID")).Delete()
+            store.WriteXml(Server.MapPath("~/App_Data/Preferences.xml"))
+        End SyncLock
+        BindUrls()
+    End Sub
+
+    ' Add puts the URL into the user's list when RequiredFieldValidator1 (group "URL") passes.
+    Private Sub AddButton_Click(sender As Object, e As EventArgs) Handles AddButton.Click
+        If Not Page.IsValid Then Return
+        SyncLock StoreLock
+            Dim store As DataSet = ReadStore()
+            Dim row As DataRow = store.Tables("URLs").NewRow()
+            row("UserName") = User.Identity.Name
+            row("URL") = URL.Text
+            store.Tables("URLs").Rows.Add(row)
+            store.WriteXml(Server.MapPath("~/App_Data/Preferences.xml"))
+        End SyncLock
+        URL.Text = ""
+        BindUrls()
+    End Sub
+
+    ' RadGrid1 lists the user's URLs, bound on every request so that its rows' menus exist for their postbacks.
+    Private Sub BindUrls()
+        RadGrid1.DataSource = New DataView(ReadStore().Tables("URLs"), "", "UserName", DataViewRowState.CurrentRows).FindRows(User.Identity.Name)
+        RadGrid1.DataBind()
     End Sub
 
     ' The user's stored preferences fill the page's fields on the first GET.
     Private Sub Page_Load(sender As Object, e As EventArgs) Handles Me.Load
+        BindUrls()
         If IsPostBack Then Return
         Dim row As DataRow = UserPreferences(ReadStore())
         If row Is Nothing Then Return

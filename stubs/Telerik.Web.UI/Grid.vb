@@ -218,6 +218,7 @@ Namespace Telerik.Web.UI
                 If Not String.IsNullOrEmpty(OnClientItemClicking) Then
                     writer.AddAttribute(HtmlTextWriterAttribute.Onclick, "var a={c:false,set_cancel:function(v){this.c=v;}};" & OnClientItemClicking & "(this,a);return !a.c;")
                 End If
+                writer.AddAttribute(HtmlTextWriterAttribute.Class, "rmLink")
                 writer.RenderBeginTag(HtmlTextWriterTag.A)
                 writer.WriteEncodedText(Items(i).Text)
                 writer.RenderEndTag()
