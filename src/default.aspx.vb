@@ -97,40 +97,43 @@ Partial Public Class preferences_default
     ' The menu of a grid row deletes that row's URL (the head script's onGridMenuClicked1 asks first).
     Protected Sub RadMenu1_ItemClick(sender As Object, e As RadMenuEventArgs)
         Dim item As GridDataItem = CType(CType(sender, RadMenu).NamingContainer, GridDataItem)
+        Dim store As DataSet
         SyncLock StoreLock
-            Dim store As DataSet = ReadStore()
+            store = ReadStore()
             store.Tables("URLs").Rows.Find(item.GetDataKeyValue("SettingID")).Delete()
-            store.WriteXml(Server.MapPath("~/App_Data/Preferences.xml"))
+            WriteStore(store)
         End SyncLock
-        BindUrls()
+        BindUrls(store)
     End Sub
 
     ' Add puts the URL into the user's list when RequiredFieldValidator1 (group "URL") passes.
     Private Sub AddButton_Click(sender As Object, e As EventArgs) Handles AddButton.Click
         If Not Page.IsValid Then Return
+        Dim store As DataSet
         SyncLock StoreLock
-            Dim store As DataSet = ReadStore()
+            store = ReadStore()
             Dim row As DataRow = store.Tables("URLs").NewRow()
             row("UserName") = User.Identity.Name
             row("URL") = URL.Text
             store.Tables("URLs").Rows.Add(row)
-            store.WriteXml(Server.MapPath("~/App_Data/Preferences.xml"))
+            WriteStore(store)
         End SyncLock
         URL.Text = ""
-        BindUrls()
+        BindUrls(store)
     End Sub
 
     ' RadGrid1 lists the user's URLs, bound on every request so that its rows' menus exist for their postbacks.
-    Private Sub BindUrls()
-        RadGrid1.DataSource = New DataView(ReadStore().Tables("URLs"), "", "UserName", DataViewRowState.CurrentRows).FindRows(User.Identity.Name)
+    Private Sub BindUrls(store As DataSet)
+        RadGrid1.DataSource = New DataView(store.Tables("URLs"), "", "UserName", DataViewRowState.CurrentRows).FindRows(User.Identity.Name)
         RadGrid1.DataBind()
     End Sub
 
     ' The user's stored preferences fill the page's fields on the first GET.
     Private Sub Page_Load(sender As Object, e As EventArgs) Handles Me.Load
-        BindUrls()
+        Dim store As DataSet = ReadStore()
+        BindUrls(store)
         If IsPostBack Then Return
-        Dim row As DataRow = UserPreferences(ReadStore())
+        Dim row As DataRow = UserPreferences(store)
         If row Is Nothing Then Return
         AuthenticationOption.SelectedValue = row("AuthenticationOption").ToString()
         MobileHomePage.SelectedValue = row("MobileHomePage").ToString()
@@ -208,7 +211,7 @@ Partial Public Class preferences_default
             row("BEAutoLogoutIdle") = BEAutoLogoutIdle.Text
             row("GoogleSecretKey") = HiddenGoogleSecretKey.Text
             If SeparatePassword.Text <> "" Then row("SeparatePassword") = HashPassword(SeparatePassword.Text)
-            store.WriteXml(Server.MapPath("~/App_Data/Preferences.xml"))
+            WriteStore(store)
         End SyncLock
         Return True
     End Function
@@ -220,7 +223,7 @@ Partial Public Class preferences_default
         End Using
     End Function
 
-    ' The store: App_Data/Preferences.xml read as a DataSet of the schema App_Data/Preferences.xsd.
+    ' The store: App_Data/Preferences.xml read and written as a DataSet of the schema App_Data/Preferences.xsd.
     Private Shared ReadOnly StoreLock As New Object()
 
     Private Function ReadStore() As DataSet
@@ -232,6 +235,10 @@ Partial Public Class preferences_default
         End SyncLock
         Return store
     End Function
+
+    Private Sub WriteStore(store As DataSet)
+        store.WriteXml(Server.MapPath("~/App_Data/Preferences.xml"))
+    End Sub
 
     Private Function UserPreferences(store As DataSet) As DataRow
         Return store.Tables("UserPreferences").Rows.Find(User.Identity.Name)
