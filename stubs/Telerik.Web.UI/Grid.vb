@@ -43,12 +43,13 @@ Namespace Telerik.Web.UI
             Next
             _rowCount = items.Count
             Dim pageCount As Integer = Math.Max(1, CInt(Math.Ceiling(_rowCount / PageSize)))
-            CurrentPageIndex = Math.Min(CurrentPageIndex, pageCount - 1)
+            CurrentPageIndex = Math.Max(0, Math.Min(CurrentPageIndex, pageCount - 1))
             Controls.Clear()
             Dim first As Integer = If(AllowPaging, CurrentPageIndex * PageSize, 0)
             Dim last As Integer = If(AllowPaging, Math.Min(first + PageSize, _rowCount), _rowCount) - 1
             For i As Integer = first To last
-                Dim item As New GridDataItem() With {.ID = "i" & i.ToString(), .DataItem = items(i)}
+                ' Named by its first data key, so that a postback from a row reaches the row the user saw.
+                Dim item As New GridDataItem() With {.ID = "i" & DataBinder.Eval(items(i), MasterTableView.DataKeyNames(0)).ToString(), .DataItem = items(i)}
                 Controls.Add(item)
                 For Each column As GridTemplateColumn In MasterTableView.Columns
                     Dim cell As New TableCell()

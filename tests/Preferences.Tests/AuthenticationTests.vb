@@ -1,8 +1,6 @@
 ' Authentication options: the chosen option's block, the authenticator key with its QR code, the separate password.
 Public Class AuthenticationTests
 
-    Private Shared ReadOnly StorePath As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "src", "App_Data", "Preferences.xml")
-
     Private Shared Function ShownKey(page As PageClient) As String
         Return Regex.Match(page.Html, "id=""SecretKey"">([^<]*)<").Groups(1).Value
     End Function
@@ -73,14 +71,14 @@ Public Class AuthenticationTests
         page.Get()
         page.PostBack("SaveButton", "", New Dictionary(Of String, String) From {{"SeparatePassword", "Pass-word-42"}})
         Assert.DoesNotContain("Pass-word-42", page.Html)
-        Dim stored As String = Regex.Match(File.ReadAllText(StorePath), "<SeparatePassword>([^<]*)<").Groups(1).Value
+        Dim stored As String = Regex.Match(File.ReadAllText(PageClient.StorePath), "<SeparatePassword>([^<]*)<").Groups(1).Value
         Assert.Matches("^[A-Za-z0-9+/=]{16,}:[A-Za-z0-9+/=]{32,}$", stored)
 
         Dim fresh As New PageClient()
         fresh.Get()
         Assert.DoesNotContain("Pass-word-42", fresh.Html)
         fresh.PostBack("SaveButton")
-        Assert.Contains("<SeparatePassword>" & stored & "<", File.ReadAllText(StorePath))
+        Assert.Contains("<SeparatePassword>" & stored & "<", File.ReadAllText(PageClient.StorePath))
     End Sub
 
 End Class

@@ -6,6 +6,8 @@ Imports System.Net.Http
 Public Class PageClient
     Public Shared ReadOnly BaseUrl As String = If(Environment.GetEnvironmentVariable("PREFERENCES_URL"), "http://127.0.0.1:8080")
     Public Shared ReadOnly PageUrl As String = BaseUrl & "/preferences/Default.aspx"
+    ' The host's store, which the tests' host (./test) starts empty.
+    Public Shared ReadOnly StorePath As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "src", "App_Data", "Preferences.xml")
     Private ReadOnly _client As HttpClient
     Public Property Html As String
     Public Property Response As HttpResponseMessage

@@ -1,6 +1,11 @@
 ' The browser extension's URLs: Add, the grid's list and pages, the row menu's Delete.
 Public Class UrlTests
 
+    ' Each test starts from an empty store, so that the URLs it adds are on the grid's first page.
+    Public Sub New()
+        File.Delete(PageClient.StorePath)
+    End Sub
+
     Private Shared Function Urls(page As PageClient) As List(Of String)
         Dim grid As String = Regex.Match(page.Html, "<table id=""RadGrid1"".*?</table>", RegexOptions.Singleline).Value
         Dim found As New List(Of String)
@@ -8,6 +13,11 @@ Public Class UrlTests
             found.Add(Net.WebUtility.HtmlDecode(cell.Groups(1).Value))
         Next
         Return found
+    End Function
+
+    ' The post target of the row menu on the row that shows this URL.
+    Private Shared Function MenuOf(page As PageClient, url As String) As String
+        Return "RadGrid1$" & Regex.Match(page.Html, "<tr id=""RadGrid1_(i\d+)"">((?!</tr>).)*" & Regex.Escape(url), RegexOptions.Singleline).Groups(1).Value & "$RadMenu1"
     End Function
 
     Private Shared Sub Add(page As PageClient, url As String)
@@ -51,6 +61,29 @@ Public Class UrlTests
         fresh.Get()
         Assert.DoesNotContain("https://delete.example/", Urls(fresh))
         Assert.Contains("https://keep.example/", Urls(fresh))
+    End Sub
+
+    ' A copy of the page from before another window's Delete (or the browser's Back) acts on the rows it shows.
+    <Fact>
+    Public Sub OlderCopyOfThePageActsOnTheRowsItShows()
+        Dim page As New PageClient()
+        page.Get()
+        For i As Integer = 1 To 13
+            Add(page, "https://row" & i.ToString() & ".example/")
+        Next
+        Dim older As New PageClient()
+        older.Get()
+        page.PostBack(MenuOf(page, "https://row1.example/"), "0")
+        older.PostBack(MenuOf(older, "https://row2.example/"), "0")
+        Assert.DoesNotContain("https://row2.example/", Urls(older))
+        Assert.Contains("https://row3.example/", Urls(older))
+
+        older.PostBack("RadGrid1", "Next")
+        page.PostBack("RadGrid1", "Next")
+        page.PostBack(MenuOf(page, "https://row13.example/"), "0")
+        older.PostBack("RadGrid1", "Prev")
+        Assert.Equal(Net.HttpStatusCode.OK, older.Response.StatusCode)
+        Assert.Equal(10, Urls(older).Count)
     End Sub
 
     <Fact>
