@@ -28,6 +28,10 @@ Public Class SaveTests
         Assert.Equal("30", fields("TOTPTimeStep"))
         Assert.Equal("True", fields("BEAutoLogoutAfterClose"))
         Assert.Equal("15", fields("BEAutoLogoutIdle"))
+        ' The store holds every user's keys and PINs: the host does not serve it.
+        Using client As New Net.Http.HttpClient()
+            Assert.Equal(Net.HttpStatusCode.NotFound, client.GetAsync(PageClient.BaseUrl & "/App_Data/Preferences.xml").Result.StatusCode)
+        End Using
     End Sub
 
     <Fact>
