@@ -48,8 +48,9 @@ Namespace Telerik.Web.UI
             Dim first As Integer = If(AllowPaging, CurrentPageIndex * PageSize, 0)
             Dim last As Integer = If(AllowPaging, Math.Min(first + PageSize, _rowCount), _rowCount) - 1
             For i As Integer = first To last
+                Dim item As New GridDataItem() With {.DataItem = items(i)}
                 ' Named by its first data key, so that a postback from a row reaches the row the user saw.
-                Dim item As New GridDataItem() With {.ID = "i" & DataBinder.Eval(items(i), MasterTableView.DataKeyNames(0)).ToString(), .DataItem = items(i)}
+                item.ID = "i" & item.GetDataKeyValue(MasterTableView.DataKeyNames(0)).ToString()
                 Controls.Add(item)
                 For Each column As GridTemplateColumn In MasterTableView.Columns
                     Dim cell As New TableCell()
