@@ -8,7 +8,7 @@ Namespace ASP
             RadBarcode1 = barcode
             barcode.ApplyStyleSheetSkin(Me)
             barcode.ID = "RadBarcode1"
-            barcode.Type = CType(23, Telerik.Web.UI.BarcodeType)
+            barcode.Type = Telerik.Web.UI.BarcodeType.QRCode
             barcode.Width = New System.Web.UI.WebControls.Unit(220.0R, System.Web.UI.WebControls.UnitType.Pixel)
             barcode.Height = New System.Web.UI.WebControls.Unit(220.0R, System.Web.UI.WebControls.UnitType.Pixel)
             CType(barcode, System.Web.UI.IAttributeAccessor).SetAttribute("style", "margin-top: -7px;")
