@@ -15,10 +15,8 @@ Partial Public Class preferences_default_aspx
         MainPanel = panel
         panel.ApplyStyleSheetSkin(Me)
         panel.ID = "MainPanel"
-        Dim size As New Unit(100.0R, UnitType.Percentage)
-        panel.Width = size
-        size = New Unit(100.0R, UnitType.Percentage)
-        panel.Height = size
+        panel.Width = New Unit(100.0R, UnitType.Percentage)
+        panel.Height = New Unit(100.0R, UnitType.Percentage)
         panel.CssClass = "mainPanel"
         Dim literal89 As LiteralControl = __BuildControl__control89()
         Dim parser As IParserAccessor = panel

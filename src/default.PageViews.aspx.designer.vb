@@ -8,7 +8,6 @@ Partial Public Class preferences_default_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control645() As Telerik.Web.UI.RadMenu
-        Dim result As Telerik.Web.UI.RadMenu
         Dim menu As Telerik.Web.UI.RadMenu = New Telerik.Web.UI.RadMenu()
         menu.TemplateControl = Me
         menu.ApplyStyleSheetSkin(Me)
@@ -32,13 +31,11 @@ Partial Public Class preferences_default_aspx
         traceData(3) = 1313
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        result = menu
-        Return result
+        Return menu
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control650() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                                            ")
         literal.TemplateControl = Me
         Dim traceData(4) As Object
@@ -48,8 +45,7 @@ Partial Public Class preferences_default_aspx
         traceData(3) = 62
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
@@ -67,7 +63,6 @@ Partial Public Class preferences_default_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control642() As Telerik.Web.UI.GridTemplateColumn
-        Dim result As Telerik.Web.UI.GridTemplateColumn
         Dim column As Telerik.Web.UI.GridTemplateColumn = New Telerik.Web.UI.GridTemplateColumn()
         column.ItemTemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control643), Nothing)
         column.UniqueName = "ActionsColumn"
@@ -75,19 +70,13 @@ Partial Public Class preferences_default_aspx
         column.AllowFiltering = False
         column.HeaderStyle.HorizontalAlign = System.Web.UI.WebControls.HorizontalAlign.Center
         column.ItemStyle.HorizontalAlign = System.Web.UI.WebControls.HorizontalAlign.Left
-        Dim headerStyle As System.Web.UI.WebControls.TableItemStyle = column.HeaderStyle
-        Dim width As System.Web.UI.WebControls.Unit = New System.Web.UI.WebControls.Unit(60R, System.Web.UI.WebControls.UnitType.Pixel)
-        headerStyle.Width = width
-        Dim itemStyle As System.Web.UI.WebControls.TableItemStyle = column.ItemStyle
-        width = New System.Web.UI.WebControls.Unit(60R, System.Web.UI.WebControls.UnitType.Pixel)
-        itemStyle.Width = width
-        result = column
-        Return result
+        column.HeaderStyle.Width = New System.Web.UI.WebControls.Unit(60R, System.Web.UI.WebControls.UnitType.Pixel)
+        column.ItemStyle.Width = New System.Web.UI.WebControls.Unit(60R, System.Web.UI.WebControls.UnitType.Pixel)
+        Return column
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control653() As System.Web.UI.DataBoundLiteralControl
-        Dim result As System.Web.UI.DataBoundLiteralControl
         Dim literal As System.Web.UI.DataBoundLiteralControl = New System.Web.UI.DataBoundLiteralControl(2, 1)
         literal.TemplateControl = Me
         literal.SetStaticString(0, vbCrLf & "                                                    ")
@@ -100,8 +89,7 @@ Partial Public Class preferences_default_aspx
         traceData(3) = 207
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     Public Sub __DataBind__control653(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -120,7 +108,6 @@ Partial Public Class preferences_default_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control651() As Telerik.Web.UI.GridTemplateColumn
-        Dim result As Telerik.Web.UI.GridTemplateColumn
         Dim column As Telerik.Web.UI.GridTemplateColumn = New Telerik.Web.UI.GridTemplateColumn()
         column.ItemTemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control652), Nothing)
         column.UniqueName = "URL"
@@ -129,10 +116,8 @@ Partial Public Class preferences_default_aspx
         column.HeaderText = "URL"
         column.HeaderStyle.HorizontalAlign = System.Web.UI.WebControls.HorizontalAlign.Left
         column.ItemStyle.HorizontalAlign = System.Web.UI.WebControls.HorizontalAlign.Left
-        Dim filterWidth As System.Web.UI.WebControls.Unit = New System.Web.UI.WebControls.Unit(565R, System.Web.UI.WebControls.UnitType.Pixel)
-        column.FilterControlWidth = filterWidth
-        result = column
-        Return result
+        column.FilterControlWidth = New System.Web.UI.WebControls.Unit(565R, System.Web.UI.WebControls.UnitType.Pixel)
+        Return column
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
@@ -204,7 +189,6 @@ Partial Public Class preferences_default_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlRadGrid1() As Telerik.Web.UI.RadGrid
-        Dim result As Telerik.Web.UI.RadGrid
         Dim grid As Telerik.Web.UI.RadGrid = New Telerik.Web.UI.RadGrid()
         RadGrid1 = grid
         grid.ApplyStyleSheetSkin(Me)
@@ -230,13 +214,11 @@ Partial Public Class preferences_default_aspx
         traceData(3) = 4584
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        result = grid
-        Return result
+        Return grid
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control660() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                                </fieldset>" & vbCrLf & "                                <br /><br />" & vbCrLf & "                            </div>" & vbCrLf & "                        ")
         Dim traceData(4) As Object
         traceData(0) = literal
@@ -245,13 +227,11 @@ Partial Public Class preferences_default_aspx
         traceData(3) = 153
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlBrowserExtensionPage() As Telerik.Web.UI.RadPageView
-        Dim result As Telerik.Web.UI.RadPageView
         Dim pageView As Telerik.Web.UI.RadPageView = New Telerik.Web.UI.RadPageView()
         BrowserExtensionPage = pageView
         pageView.ApplyStyleSheetSkin(Me)
@@ -308,13 +288,11 @@ Partial Public Class preferences_default_aspx
         traceData(3) = 8173
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        result = pageView
-        Return result
+        Return pageView
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control661() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                    <!-- End of Browser Extension Tab -->                                              " & vbCrLf & vbCrLf & "                        ")
         Dim traceData(4) As Object
         traceData(0) = literal
@@ -323,13 +301,11 @@ Partial Public Class preferences_default_aspx
         traceData(3) = 135
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlRadMultiPage1() As Telerik.Web.UI.RadMultiPage
-        Dim result As Telerik.Web.UI.RadMultiPage
         Dim multiPage As Telerik.Web.UI.RadMultiPage = New Telerik.Web.UI.RadMultiPage()
         RadMultiPage1 = multiPage
         multiPage.ApplyStyleSheetSkin(Me)
@@ -351,10 +327,8 @@ Partial Public Class preferences_default_aspx
         Dim colorThemePageView As Telerik.Web.UI.RadPageView
         Dim afterColorThemeLiteral As System.Web.UI.LiteralControl
         Dim parser As System.Web.UI.IParserAccessor
-        Dim size As System.Web.UI.WebControls.Unit = New System.Web.UI.WebControls.Unit(1095R, System.Web.UI.WebControls.UnitType.Pixel)
-        multiPage.Width = size
-        size = New System.Web.UI.WebControls.Unit(100R, System.Web.UI.WebControls.UnitType.Percentage)
-        multiPage.Height = size
+        multiPage.Width = New System.Web.UI.WebControls.Unit(1095R, System.Web.UI.WebControls.UnitType.Pixel)
+        multiPage.Height = New System.Web.UI.WebControls.Unit(100R, System.Web.UI.WebControls.UnitType.Percentage)
         multiPage.CssClass = "multiPage"
         leadingLiteral = __BuildControl__control103()
         parser = multiPage
@@ -394,13 +368,11 @@ Partial Public Class preferences_default_aspx
         traceData(3) = 105101
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        result = multiPage
-        Return result
+        Return multiPage
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control662() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "     " & vbCrLf & "                <div style=""padding-top:10px; padding-left: 945px; white-space: nowrap !important;"">" & vbCrLf & "                    ")
         Dim traceData(4) As Object
         traceData(0) = literal
@@ -409,13 +381,11 @@ Partial Public Class preferences_default_aspx
         traceData(3) = 131
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control663() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("Save")
         Dim traceData(4) As Object
         traceData(0) = literal
@@ -424,13 +394,11 @@ Partial Public Class preferences_default_aspx
         traceData(3) = 4
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlSaveButton() As System.Web.UI.WebControls.LinkButton
-        Dim result As System.Web.UI.WebControls.LinkButton
         Dim button As System.Web.UI.WebControls.LinkButton = New System.Web.UI.WebControls.LinkButton()
         SaveButton = button
         button.ApplyStyleSheetSkin(Me)
@@ -447,13 +415,11 @@ Partial Public Class preferences_default_aspx
         traceData(3) = 127
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        result = button
-        Return result
+        Return button
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control664() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                    ")
         Dim traceData(4) As Object
         traceData(0) = literal
@@ -462,13 +428,11 @@ Partial Public Class preferences_default_aspx
         traceData(3) = 22
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control665() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl("Save & Close")
         Dim traceData(4) As Object
         traceData(0) = literal
@@ -477,13 +441,11 @@ Partial Public Class preferences_default_aspx
         traceData(3) = 12
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlSaveCloseButton() As System.Web.UI.WebControls.LinkButton
-        Dim result As System.Web.UI.WebControls.LinkButton
         Dim button As System.Web.UI.WebControls.LinkButton = New System.Web.UI.WebControls.LinkButton()
         SaveCloseButton = button
         button.ApplyStyleSheetSkin(Me)
@@ -500,13 +462,11 @@ Partial Public Class preferences_default_aspx
         traceData(3) = 140
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        result = button
-        Return result
+        Return button
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control666() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "                </div>" & vbCrLf & "            </div>" & vbCrLf & vbCrLf & "        ")
         Dim traceData(4) As Object
         traceData(0) = literal
@@ -515,13 +475,11 @@ Partial Public Class preferences_default_aspx
         traceData(3) = 56
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlRegularExpressionValidator1() As System.Web.UI.WebControls.RegularExpressionValidator
-        Dim result As System.Web.UI.WebControls.RegularExpressionValidator
         Dim validator As System.Web.UI.WebControls.RegularExpressionValidator = New System.Web.UI.WebControls.RegularExpressionValidator()
         RegularExpressionValidator1 = validator
         validator.ApplyStyleSheetSkin(Me)
@@ -537,13 +495,11 @@ Partial Public Class preferences_default_aspx
         traceData(3) = 306
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        result = validator
-        Return result
+        Return validator
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control667() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "        ")
         Dim traceData(4) As Object
         traceData(0) = literal
@@ -552,13 +508,11 @@ Partial Public Class preferences_default_aspx
         traceData(3) = 10
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlRegularExpressionValidator2() As System.Web.UI.WebControls.RegularExpressionValidator
-        Dim result As System.Web.UI.WebControls.RegularExpressionValidator
         Dim validator As System.Web.UI.WebControls.RegularExpressionValidator = New System.Web.UI.WebControls.RegularExpressionValidator()
         RegularExpressionValidator2 = validator
         validator.ApplyStyleSheetSkin(Me)
@@ -574,13 +528,11 @@ Partial Public Class preferences_default_aspx
         traceData(3) = 288
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        result = validator
-        Return result
+        Return validator
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control668() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "        ")
         Dim traceData(4) As Object
         traceData(0) = literal
@@ -589,13 +541,11 @@ Partial Public Class preferences_default_aspx
         traceData(3) = 10
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlRegularExpressionValidator3() As System.Web.UI.WebControls.RegularExpressionValidator
-        Dim result As System.Web.UI.WebControls.RegularExpressionValidator
         Dim validator As System.Web.UI.WebControls.RegularExpressionValidator = New System.Web.UI.WebControls.RegularExpressionValidator()
         RegularExpressionValidator3 = validator
         validator.ApplyStyleSheetSkin(Me)
@@ -611,13 +561,11 @@ Partial Public Class preferences_default_aspx
         traceData(3) = 280
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        result = validator
-        Return result
+        Return validator
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control669() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "        ")
         Dim traceData(4) As Object
         traceData(0) = literal
@@ -626,13 +574,11 @@ Partial Public Class preferences_default_aspx
         traceData(3) = 10
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlRegularExpressionValidator4() As System.Web.UI.WebControls.RegularExpressionValidator
-        Dim result As System.Web.UI.WebControls.RegularExpressionValidator
         Dim validator As System.Web.UI.WebControls.RegularExpressionValidator = New System.Web.UI.WebControls.RegularExpressionValidator()
         RegularExpressionValidator4 = validator
         validator.ApplyStyleSheetSkin(Me)
@@ -648,13 +594,11 @@ Partial Public Class preferences_default_aspx
         traceData(3) = 276
         traceData(4) = False
         Me.__PageInspector_SetTraceData(traceData)
-        result = validator
-        Return result
+        Return validator
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control670() As System.Web.UI.LiteralControl
-        Dim result As System.Web.UI.LiteralControl
         Dim literal As System.Web.UI.LiteralControl = New System.Web.UI.LiteralControl(vbCrLf & "        ")
         Dim traceData(4) As Object
         traceData(0) = literal
@@ -663,8 +607,7 @@ Partial Public Class preferences_default_aspx
         traceData(3) = 10
         traceData(4) = True
         Me.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        Return literal
     End Function
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control103() As System.Web.UI.LiteralControl
