@@ -158,7 +158,7 @@ Partial Public Class preferences_default_aspx
         Dim __ctrl4 As HtmlTitle
         Dim __ctrl5 As System.Web.UI.WebControls.Literal
         Dim __ctrl6 As RadCodeBlock
-        Dim __parser As IParserAccessor = CType(__ctrl, IParserAccessor)
+        Dim __parser As IParserAccessor = __ctrl
         __parser.AddParsedSubObject(__ctrl1)
         __ctrl2 = Me.__BuildControl__control4()
         __parser.AddParsedSubObject(__ctrl2)
