@@ -15,9 +15,14 @@ Public Class UrlTests
         Return found
     End Function
 
+    ' The grid row that shows this URL, up to the URL; its first group is the row's ID.
+    Private Shared Function RowOf(page As PageClient, url As String) As Match
+        Return Regex.Match(page.Html, "<tr id=""RadGrid1_(i\d+)"">((?!</tr>).)*" & Regex.Escape(url), RegexOptions.Singleline)
+    End Function
+
     ' The post target of the row menu on the row that shows this URL.
     Private Shared Function MenuOf(page As PageClient, url As String) As String
-        Return "RadGrid1$" & Regex.Match(page.Html, "<tr id=""RadGrid1_(i\d+)"">((?!</tr>).)*" & Regex.Escape(url), RegexOptions.Singleline).Groups(1).Value & "$RadMenu1"
+        Return "RadGrid1$" & RowOf(page, url).Groups(1).Value & "$RadMenu1"
     End Function
 
     Private Shared Sub Add(page As PageClient, url As String)
@@ -51,9 +56,8 @@ Public Class UrlTests
         page.Get()
         Add(page, "https://keep.example/")
         Add(page, "https://delete.example/")
-        Dim row As Match = Regex.Match(page.Html, "<tr id=""RadGrid1_(i\d+)"">((?!</tr>).)*https://delete\.example/", RegexOptions.Singleline)
-        Assert.Contains("onGridMenuClicked1(this,a)", row.Value)
-        page.PostBack("RadGrid1$" & row.Groups(1).Value & "$RadMenu1", "0")
+        Assert.Contains("onGridMenuClicked1(this,a)", RowOf(page, "https://delete.example/").Value)
+        page.PostBack(MenuOf(page, "https://delete.example/"), "0")
         Assert.DoesNotContain("https://delete.example/", Urls(page))
         Assert.Contains("https://keep.example/", Urls(page))
 
